@@ -139,7 +139,7 @@ Public Class Cuotas
 
     End Function
 
-    Private Sub TextBox10_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox10.KeyDown
+    Friend Sub TextBox10_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox10.KeyDown
         If e.KeyCode = Keys.Escape Then
             ' Opens buscaCliente with dondeBuscaCliente set to "Cuotas", as the Bus button does.
             dondeBuscaCliente = "Cuotas"

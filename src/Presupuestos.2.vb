@@ -41,4 +41,36 @@ Partial Public Class Presupuestos
         End Try
     End Sub
 
+    Private Sub Presupuestos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Dim p = Principal
+
+        Location = New Point((p.Width - Me.Width) / 2, 2)
+        TextBox1.Text = Date.Now.ToString("dd/MM/yyyy")
+        conexcli.Open()
+        Dim TablaRes As New DataTable
+        Dim DB As New OleDbDataAdapter("SELECT * FROM clientes", conexcli)
+        DB.Fill(TablaRes)
+        conexcli.Close()
+        DataGridView3.DataSource = TablaRes
+        TextBox10.Select()
+
+    End Sub
+
+    Private Sub Presupuestos_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+
+        Select Case e.KeyCode
+
+            Case Keys.Down
+                e.Handled = True
+                SendKeys.Send("{TAB}")
+
+            Case Keys.Up
+                e.Handled = True
+                SendKeys.Send("+{TAB}")
+
+        End Select
+
+    End Sub
+
 End Class

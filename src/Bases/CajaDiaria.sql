@@ -1,0 +1,1 @@
+CREATE TABLE varios (id INTEGER PRIMARY KEY AUTOINCREMENT, fecha DATETIME, hora TEXT, codcli TEXT, descli TEXT, total DOUBLE, nrocomp TEXT, tipocomp TEXT, estado TEXT, contado DOUBLE, transferencia DOUBLE, debito DOUBLE, credito DOUBLE, cheque DOUBLE, otros DOUBLE);

@@ -1,0 +1,2 @@
+CREATE TABLE clientes (nom_client TEXT, raz_client TEXT, dom_client TEXT, loc_client TEXT, pro_client TEXT, cpo_client TEXT, tel_client TEXT, iva_client TEXT, ema_client TEXT, doc_client TEXT, cui_client TEXT, cod_client TEXT, obs_client TEXT, fal_client TEXT, fac_client TEXT);
+INSERT INTO clientes VALUES ('CONSUMIDOR FINAL', 'CONSUMIDOR FINAL', '-', '-', '-', '', '', 'CONSUMIDOR FINAL', '', 'DNI', '0', '0001', '', '', 'B');

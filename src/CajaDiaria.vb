@@ -1,0 +1,29 @@
+''' <summary>
+''' The cash form of a Cuotas movement: who pays, the amount to collect and how it is paid.
+''' CajaDiaria1 (collect), CajaDiaria1a (void), CajaDiaria2 (extra) and CajaDiaria3 (plan) take
+''' this layout, and each records its movement through Cuotas when Aceptar is clicked.
+''' </summary>
+Public Class CajaDiaria
+
+    Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
+
+        Aceptar()
+        Me.Close()
+
+    End Sub
+
+    Protected Overridable Function Aceptar()
+
+    End Function
+
+    ''' <summary>
+    ''' Reloads the instalments and totals of the plan that is Cuotas' current row.
+    ''' </summary>
+    Protected Function RecargarCuotas()
+
+        Cuotas.DataGridView3.DataSource = Cuotas.CargoCuotasCliente2(Cuotas.DataGridView2.Rows(Cuotas.DataGridView2.CurrentCellAddress.Y).Cells(3).Value)
+        Cuotas.SumarCuotasPagadas()
+
+    End Function
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' A "wait" notice shown while a list loads.
+''' </summary>
+Public Class esperePlis
+
+End Class
