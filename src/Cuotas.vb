@@ -156,13 +156,9 @@ Public Class Cuotas
                     DataGridView1.CurrentCell = Me.DataGridView1.Item(11, I)
                     TextBox11.Text = DataGridView1.Rows(I).Cells(0).Value
                     TextBox11.Select()
-                    ' Stops at one row because the grid's new-row placeholder cannot be removed.
-                    While (DataGridView2.RowCount > 1)
-                        DataGridView2.Rows.Remove(DataGridView2.CurrentRow)
-                    End While
-                    While (DataGridView3.RowCount > 1)
-                        DataGridView3.Rows.Remove(DataGridView3.CurrentRow)
-                    End While
+                    ' The instalments of the previous customer go by binding no rows, as Load does:
+                    ' removing the rows one by one makes Mono's grid add a pending row in their place.
+                    DataGridView3.DataSource = CargoCuotasCliente2("  ")
                     DataGridView2.DataSource = CargoCuotasCliente(TextBox10.Text)
                     ' The placeholder row always counts, so more than one row means the customer
                     ' has at least one plan.

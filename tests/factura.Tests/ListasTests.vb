@@ -53,8 +53,10 @@ Public Class ListasTests
         Dim lista As formListaCtasCtesCliente = Global.factura.My.MyProject.Forms.formListaCtasCtesCliente
         Assert.Equal({"1234|1|1000", "1234|2|", "1234|3|"}, lista.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(f) f.Cells(3).Value & "|" & f.Cells(5).Value & "|" & f.Cells(8).Value.ToString()))
         lista.Close()
-        c.Close()
-        CuotasDe("12").Button5.PerformClick()
+        c.TextBox10.Text = "12"
+        Tecla(c.TextBox10, Keys.Enter)
+        Assert.Equal({"GOMEZ ANA", "0,00"}, {c.TextBox11.Text, c.Label7.Text})
+        c.Button5.PerformClick()
         Assert.Equal(0, Global.factura.My.MyProject.Forms.formListaCtasCtesCliente.DataGridView1.Rows.Count)
     End Sub
 
