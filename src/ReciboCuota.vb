@@ -1,3 +1,4 @@
+' STAND-IN for a report of the report engine the program printed with, which is not to be had here (see README).
 Imports System.Data.OleDb
 ''' <summary>
 ''' STAND-IN for the receipt the program printed through its report engine, which is not to be had
