@@ -3,10 +3,6 @@
 ' program relies on is done here too: a database per .mdb name under the TMNET folder (else the program's
 ' own folder), made from Bases\<name>.sql when missing; parameters bound by position; a String converted
 ' with the current culture to the type of the column it fills; Access SQL such as "delete * from t".
-Imports System.Globalization
-Imports System.IO
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

@@ -3,8 +3,6 @@
 ' program's proxy (WSPSA4.PersonaServiceA4) calls: dummy, with the state of its servers, and getPersona,
 ' with the persona of that idPersona in personas.xml beside it, or a SOAP fault when there is none.
 ' Token and sign are not checked: the sign-in service (WSAA) is not rebuilt.
-Imports System.IO
-Imports System.Net
 
 Module Padron
 

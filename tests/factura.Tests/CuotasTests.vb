@@ -1,4 +1,3 @@
-Imports factura
 
 Public Class CuotasTests
     Inherits Pantalla

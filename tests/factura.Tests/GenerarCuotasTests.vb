@@ -1,4 +1,3 @@
-Imports factura
 
 Public Class GenerarCuotasTests
     Inherits Pantalla

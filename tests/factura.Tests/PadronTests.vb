@@ -1,5 +1,3 @@
-Imports System.Net
-Imports System.Web.Services.Protocols
 
 Public Class PadronTests
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports factura
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
