@@ -17,6 +17,16 @@ Public Class ListasTests
         Tecla(busca, Keys.Enter)
         Assert.Equal({"0012", "GOMEZ ANA"}, {c.TextBox10.Text, c.TextBox11.Text})
         Assert.True(busca.IsDisposed)
+        ' A double click on the row as the grid gets it: with the pointer over the row.
+        c.btnBuscarCli.PerformClick()
+        busca = Global.factura.My.MyProject.Forms.buscaCliente
+        busca.TextBox1.Text = "PER"
+        Application.DoEvents()
+        Dim celda = busca.DataGridView1.GetCellDisplayRectangle(0, 0, False)
+        Cursor.Position = busca.DataGridView1.PointToScreen(New Drawing.Point(celda.X + 5, celda.Y + 5))
+        Evento(busca.DataGridView1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"0007", "PEREZ JUAN", "3000,00"}, {c.TextBox10.Text, c.TextBox11.Text, c.Label7.Text})
+        Assert.True(busca.IsDisposed)
     End Sub
 
     <Fact>
