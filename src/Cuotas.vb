@@ -627,6 +627,26 @@ Public Class Cuotas
 
     End Function
 
+    ''' <summary>
+    ''' Mono's grid makes new columns each time DataSource is set, so the setup of Load is done again
+    ''' after every binding.
+    ''' </summary>
+    Private Sub DataGridView2_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles DataGridView2.DataBindingComplete
+
+        OcultarColumnas2()
+        NombrarColumnas2()
+        AjustarAnchoColumnas2()
+
+    End Sub
+
+    Private Sub DataGridView3_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles DataGridView3.DataBindingComplete
+
+        OcultarColumnas3()
+        NombrarColumnas3()
+        AjustarAnchoColumnas3()
+
+    End Sub
+
     Function BorrarRenglones3()
 
         ' Walks backwards so removing a row does not shift rows not yet checked. The new-row

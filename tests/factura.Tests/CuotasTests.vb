@@ -46,6 +46,8 @@ Public Class CuotasTests
         Assert.Equal("1234", c.DataGridView2.Rows(0).Cells(3).Value)
         Assert.Equal(3, c.DataGridView3.Rows.Count - 1)
         Assert.Equal({"3000,00", "1000,00", "2000,00"}, {c.Label7.Text, c.Label8.Text, c.Label12.Text})
+        Assert.False(c.DataGridView3.Columns("codcli").Visible)
+        Assert.Equal("Cuota $", c.DataGridView3.Columns(6).HeaderText)
     End Sub
 
     <Fact>
