@@ -377,6 +377,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo.Close()
         Catch ex As Exception
+            conexcuo.Close()
             MsgBox("NO SE PUDO GENERAR LOS REGISTROS DE LAS CUOTAS", MsgBoxStyle.Critical, "ERROR")
         End Try
 

@@ -53,6 +53,13 @@ Public Class GenerarCuotasTests
         Dim textos = Mensajes(Sub() caja.btnAceptar.PerformClick())
         Assert.Equal("NO SE PUDO GENERAR LOS REGISTROS DE LAS CUOTAS", textos.First())
         Assert.Equal(0, Sql("Cuotas", "SELECT * FROM cuotas1").Rows.Count + Sql("Cuotas", "SELECT * FROM cuotas2").Rows.Count + Sql("CajaDiaria", "SELECT * FROM varios").Rows.Count)
+        ' The amount corrected, the next Generar Cuotas writes the plan.
+        Dim c As Cuotas = Global.factura.My.MyProject.Forms.Cuotas
+        c.TextBox4.Text = "800"
+        c.btnGenerarCuotas.PerformClick()
+        Assert.Empty(Mensajes(Sub() Global.factura.My.MyProject.Forms.CajaDiaria3.btnAceptar.PerformClick()))
+        Assert.Equal({"1234", 800.0}, Sql("Cuotas", "SELECT nrorem, impcuota FROM cuotas1").Rows.Cast(Of DataRow).Single().ItemArray)
+        Assert.Equal({1L, 2L, 3L}, Sql("Cuotas", "SELECT nrocuo FROM cuotas2 WHERE impcuo = 800").Rows.Cast(Of DataRow).Select(Function(f) f(0)))
     End Sub
 
 End Class
