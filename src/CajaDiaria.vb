@@ -17,9 +17,11 @@ Public Class CajaDiaria
     End Function
 
     ''' <summary>
-    ''' Reloads the instalments and totals of the plan that is Cuotas' current row.
+    ''' Reloads the instalments and totals of the plan that is Cuotas' current row, if there is one.
     ''' </summary>
     Protected Function RecargarCuotas()
+
+        If Cuotas.DataGridView2.CurrentRow Is Nothing Then Exit Function
 
         Cuotas.DataGridView3.DataSource = Cuotas.CargoCuotasCliente2(Cuotas.DataGridView2.Rows(Cuotas.DataGridView2.CurrentCellAddress.Y).Cells(3).Value)
         Cuotas.SumarCuotasPagadas()

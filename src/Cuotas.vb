@@ -120,8 +120,11 @@ Public Class Cuotas
         Dim TablaRes As New DataTable
         Dim DB As New OleDbDataAdapter("SELECT * FROM cuotas2 WHERE nrorem LIKE @busqueda", conexcuo)
         DB.SelectCommand.Parameters.AddWithValue("@busqueda", busqueda)
-        DB.Fill(TablaRes)
-        conexcuo.Close()
+        Try
+            DB.Fill(TablaRes)
+        Finally
+            conexcuo.Close()
+        End Try
         Return TablaRes
     End Function
 
@@ -407,6 +410,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo.Close()
         Catch ex As Exception
+            conexcuo.Close()
             MsgBox("NO SE PUDO GENERAR LOS REGISTROS DE LAS CUOTAS", MsgBoxStyle.Critical, "ERROR")
         End Try
 
@@ -434,6 +438,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo.Close()
         Catch ex As Exception
+            conexcuo.Close()
             MsgBox("NO SE PUDO GENERAR LOS REGISTROS DE LAS CUOTAS", MsgBoxStyle.Critical, "ERROR")
         End Try
 
@@ -466,6 +471,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo.Close()
         Catch ex As Exception
+            conexcuo.Close()
             MsgBox("NO SE PUDO GENERAR EL REGISTRO DE LA CUOTA EXTRA", MsgBoxStyle.Critical, "ERROR")
         End Try
 
@@ -491,6 +497,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo.Close()
         Catch ex As Exception
+            conexcuo.Close()
             MsgBox("NO SE PUDO GENERAR EL PAGO DE LA CUOTA", MsgBoxStyle.Critical, "ERROR")
         End Try
 
@@ -515,6 +522,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo.Close()
         Catch ex As Exception
+            conexcuo.Close()
             MsgBox("NO SE PUDO GENERAR EL PAGO DE LA CUOTA", MsgBoxStyle.Critical, "ERROR")
         End Try
 
@@ -759,6 +767,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo1.Close()
         Catch ex As Exception
+            conexcuo1.Close()
             MsgBox("NO SE PUDO GENERAR EL REGISTRO PARA LA IMPRESION", MsgBoxStyle.Critical, "ERROR")
         End Try
     End Function
@@ -792,6 +801,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo1.Close()
         Catch ex As Exception
+            conexcuo1.Close()
             MsgBox("NO SE PUDO GENERAR EL REGISTRO PARA LA IMPRESION", MsgBoxStyle.Critical, "ERROR")
         End Try
     End Function
@@ -821,6 +831,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo1.Close()
         Catch ex As Exception
+            conexcuo1.Close()
             MsgBox("NO SE PUDO GENERAR EL REGISTRO PARA LA IMPRESION", MsgBoxStyle.Critical, "ERROR")
         End Try
     End Function
@@ -855,6 +866,7 @@ Public Class Cuotas
             comando.ExecuteNonQuery()
             conexcuo1.Close()
         Catch ex As Exception
+            conexcuo1.Close()
             MsgBox("NO SE PUDO GENERAR EL REGISTRO PARA LA IMPRESION", MsgBoxStyle.Critical, "ERROR")
         End Try
     End Function
@@ -1074,8 +1086,9 @@ Public Class Cuotas
     End Function
 
     ''' <summary>
-    ''' The next receipt id is MAX(ID) of the print table plus one. The + turns the String from
-    ''' ToString into a number, so 41 gives 42, which is padded below to "000042".
+    ''' The next receipt id is MAX(ID) of the print table plus one. Val turns the text from ToString
+    ''' into a number, 0 for an empty table, so 41 gives 42, which is padded below to "000042", and
+    ''' an empty table gives "000001".
     ''' </summary>
     Function SacarUltimo()
 
@@ -1088,7 +1101,7 @@ Public Class Cuotas
         Dim resp As OleDbDataReader = comando.ExecuteReader
 
         If resp.Read Then
-            numero = (resp.Item(0).ToString + 1)
+            numero = (Val(resp.Item(0).ToString) + 1)
         End If
         resp.Close()
         conexcuo1.Close()

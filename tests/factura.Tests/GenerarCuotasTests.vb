@@ -62,4 +62,22 @@ Public Class GenerarCuotasTests
         Assert.Equal({1L, 2L, 3L}, Sql("Cuotas", "SELECT nrocuo FROM cuotas2 WHERE impcuo = 800").Rows.Cast(Of DataRow).Select(Function(f) f(0)))
     End Sub
 
+    <Fact>
+    Public Sub Una_fecha_que_no_es_fecha_termina_en_mensajes_y_la_siguiente_vez_se_genera()
+        Dim caja = Generar("0", "1000")
+        Dim c As Cuotas = Global.factura.My.MyProject.Forms.Cuotas
+        c.TextBox1.Text = "31/02/2026"
+        Assert.Contains("NO SE PUDO GENERAR LOS REGISTROS DE LAS CUOTAS", Mensajes(Sub() caja.btnAceptar.PerformClick()))
+        ' Again with a down payment, whose cash entry and receipt fail too.
+        c.TextBox3.Text = "500"
+        c.btnGenerarCuotas.PerformClick()
+        Assert.Contains("NO SE PUDO GENERAR EL REGISTRO PARA LA IMPRESION", Mensajes(Sub() Global.factura.My.MyProject.Forms.CajaDiaria3.btnAceptar.PerformClick()))
+        Assert.Equal(0, Sql("Cuotas", "SELECT * FROM cuotas1").Rows.Count + Sql("Cuotas", "SELECT * FROM cuotas2").Rows.Count + Sql("CajaDiaria", "SELECT * FROM varios").Rows.Count)
+        c.TextBox1.Text = Date.Today.ToString("dd/MM/yyyy")
+        c.btnGenerarCuotas.PerformClick()
+        Assert.Empty(Mensajes(Sub() Global.factura.My.MyProject.Forms.CajaDiaria3.btnAceptar.PerformClick()))
+        Assert.Equal(4, Sql("Cuotas", "SELECT * FROM cuotas2").Rows.Count)
+        Assert.Equal({"Entrega", "000001"}, Sql("CajaDiaria", "SELECT tipocomp, nrocomp FROM varios").Rows.Cast(Of DataRow).Single().ItemArray)
+    End Sub
+
 End Class

@@ -73,4 +73,24 @@ Public Class PagosTests
         Assert.Equal(0, Sql("CajaDiaria", "SELECT * FROM varios").Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub Cobrar_Extra_y_Anular_sin_elegir_la_cuota_avisan_y_despues_se_cobra()
+        Plan()
+        Dim c = CuotasDe("7")
+        Dim f = Global.factura.My.MyProject.Forms
+        c.Button1.PerformClick()
+        Assert.Equal({"NO SE PUDO GENERAR EL PAGO DE LA CUOTA", "NO SE PUDO GUARDAR LA CAJA DIARIA", "NO SE PUDO GENERAR EL REGISTRO PARA LA IMPRESION"}, Mensajes(Sub() f.CajaDiaria1.btnAceptar.PerformClick()))
+        c.Button3.PerformClick()
+        Assert.Contains("NO SE PUDO GENERAR EL REGISTRO DE LA CUOTA EXTRA", Mensajes(Sub() f.CajaDiaria2.btnAceptar.PerformClick()))
+        c.Button6.PerformClick()
+        Assert.Contains("NO SE PUDO GENERAR EL REGISTRO PARA LA IMPRESION", Mensajes(Sub() f.CajaDiaria1a.btnAceptar.PerformClick()))
+        ' The print table is left empty, so the next receipt is the first.
+        ClicFila(c.DataGridView3, 0)
+        Assert.Equal("000001", c.txtid.Text)
+        c.Button1.PerformClick()
+        Assert.Empty(Mensajes(Sub() f.CajaDiaria1.btnAceptar.PerformClick()))
+        Assert.Equal({1000.0, 1000.0}, Fila("Cuotas", "SELECT pagocuo, imptot FROM cuotas2 WHERE nrocuo = 1"))
+        Assert.Equal({"000001", 1000.0}, Fila("Cuotas1", "SELECT id_l, imptotal FROM cuotas1"))
+    End Sub
+
 End Class
