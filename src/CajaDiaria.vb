@@ -17,11 +17,11 @@ Public Class CajaDiaria
     End Function
 
     ''' <summary>
-    ''' Reloads the instalments and totals of the plan that is Cuotas' current row, if there is one.
+    ''' Reloads the instalments and totals of Cuotas' current plan row, as a click on it does.
     ''' </summary>
     Protected Function RecargarCuotas()
 
-        If Cuotas.DataGridView2.CurrentRow Is Nothing Then Exit Function
+        If Cuotas.DataGridView2.CurrentRow Is Nothing OrElse IsDBNull(Cuotas.DataGridView2.CurrentRow.Cells(3).Value) Then Exit Function
 
         Cuotas.DataGridView3.DataSource = Cuotas.CargoCuotasCliente2(Cuotas.DataGridView2.Rows(Cuotas.DataGridView2.CurrentCellAddress.Y).Cells(3).Value)
         Cuotas.SumarCuotasPagadas()

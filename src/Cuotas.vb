@@ -672,9 +672,11 @@ Public Class Cuotas
 
     ''' <summary>
     ''' Reloads the instalments of the remito in column 3 of the clicked plan row and recomputes the
-    ''' totals.
+    ''' totals. A row without a remito, such as the empty last one, changes nothing.
     ''' </summary>
     Private Sub DataGridView2_Click(sender As Object, e As EventArgs) Handles DataGridView2.Click
+
+        If DataGridView2.CurrentRow Is Nothing OrElse IsDBNull(DataGridView2.CurrentRow.Cells(3).Value) Then Exit Sub
 
         BorrarRenglones3()
 
@@ -684,10 +686,12 @@ Public Class Cuotas
     End Sub
 
     ''' <summary>
-    ''' Needs a current cell in DataGridView3. With none, the row index is -1 and Rows throws.
+    ''' Does nothing without a current instalment: no current cell, as for a customer without plans,
+    ''' or the empty last row, which has no id.
     ''' </summary>
     Private Sub DataGridView3_Click(sender As Object, e As EventArgs) Handles DataGridView3.Click
 
+        If DataGridView3.CurrentRow Is Nothing OrElse IsDBNull(DataGridView3.CurrentRow.Cells(10).Value) Then Exit Sub
 
         TextBox5.Text = DataGridView3.Rows(DataGridView3.CurrentCellAddress.Y).Cells(5).Value
         TextBox6.Text = Format(DataGridView3.Rows(DataGridView3.CurrentCellAddress.Y).Cells(6).Value, "0.00")

@@ -68,6 +68,15 @@ Public Class CuotasTests
         Assert.Equal({"2", "1000,00", "0.00", "000001", "1000,00"}, {c.TextBox5.Text, c.TextBox6.Text, c.TextBox7.Text, c.txtid.Text, c.TextBox8.Text})
         ClicFila(c.DataGridView3, 0)
         Assert.Equal({"50,00", "1050,00"}, {c.TextBox7.Text, c.TextBox8.Text})
+        ' A click on the empty last row of the plans changes nothing, and one on the grids of a
+        ' customer without plans does nothing either.
+        ClicFila(c.DataGridView2, 1)
+        Assert.Equal({"1", "50,00", "3000,00"}, {c.TextBox5.Text, c.TextBox7.Text, c.Label7.Text})
+        c.TextBox10.Text = "12"
+        Tecla(c.TextBox10, Keys.Enter)
+        Evento(c.DataGridView2, "OnClick", EventArgs.Empty)
+        Evento(c.DataGridView3, "OnClick", EventArgs.Empty)
+        ClicFila(c.DataGridView3, 0)
     End Sub
 
     <Fact>

@@ -74,6 +74,17 @@ Public Class PagosTests
     End Sub
 
     <Fact>
+    Public Sub Tras_un_clic_en_la_fila_vacia_de_planes_Cobrar_Cuota_cobra_la_cuota_elegida()
+        Plan()
+        Dim c = CuotasDe("7")
+        ClicFila(c.DataGridView3, 0)
+        ClicFila(c.DataGridView2, 1)
+        c.Button1.PerformClick()
+        Mensajes(Sub() Global.factura.My.MyProject.Forms.CajaDiaria1.btnAceptar.PerformClick())
+        Assert.Equal({1000.0, 1000.0}, Fila("Cuotas", "SELECT pagocuo, imptot FROM cuotas2 WHERE nrocuo = 1"))
+    End Sub
+
+    <Fact>
     Public Sub Cobrar_Extra_y_Anular_sin_elegir_la_cuota_avisan_y_despues_se_cobra()
         Plan()
         Dim c = CuotasDe("7")
