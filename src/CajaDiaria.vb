@@ -21,10 +21,7 @@ Public Class CajaDiaria
     ''' </summary>
     Protected Function RecargarCuotas()
 
-        If Cuotas.DataGridView2.CurrentRow Is Nothing OrElse IsDBNull(Cuotas.DataGridView2.CurrentRow.Cells(3).Value) Then Exit Function
-
-        Cuotas.DataGridView3.DataSource = Cuotas.CargoCuotasCliente2(Cuotas.DataGridView2.Rows(Cuotas.DataGridView2.CurrentCellAddress.Y).Cells(3).Value)
-        Cuotas.SumarCuotasPagadas()
+        Cuotas.DataGridView2_Click(Cuotas.DataGridView2, EventArgs.Empty)
 
     End Function
 

@@ -674,7 +674,7 @@ Public Class Cuotas
     ''' Reloads the instalments of the remito in column 3 of the clicked plan row and recomputes the
     ''' totals. A row without a remito, such as the empty last one, changes nothing.
     ''' </summary>
-    Private Sub DataGridView2_Click(sender As Object, e As EventArgs) Handles DataGridView2.Click
+    Friend Sub DataGridView2_Click(sender As Object, e As EventArgs) Handles DataGridView2.Click
 
         If DataGridView2.CurrentRow Is Nothing OrElse IsDBNull(DataGridView2.CurrentRow.Cells(3).Value) Then Exit Sub
 
