@@ -25,7 +25,7 @@ Public Class Cuotas
     ''' Runs on KeyUp, after the focused control has already had the KeyDown. KeyPreview lets the
     ''' form see keys from every control.
     ''' </summary>
-    Private Sub FormularioVarios_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub Cuotas_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
 
@@ -41,7 +41,7 @@ Public Class Cuotas
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Cuotas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         TextBox11.CharacterCasing = CharacterCasing.Upper
 
@@ -733,8 +733,8 @@ Public Class Cuotas
     ''' </summary>
     Function EliminarCuotaImpre()
         conexcuo1.Open()
-        Dim consulta As OleDbCommand = New OleDbCommand("delete * from cuotas1", conexcuo1)
-        consulta.ExecuteNonQuery()
+        Dim comando As New OleDbCommand("delete * from cuotas1", conexcuo1)
+        comando.ExecuteNonQuery()
         conexcuo1.Close()
     End Function
 
@@ -1123,8 +1123,8 @@ Public Class Cuotas
 
         ' The totals are Single, with about seven significant digits, so cents stay exact only for
         ' totals well under a million.
-        Dim langCode As Single
-        Dim langCode2 As Single
+        Dim impcuo As Single
+        Dim pagocuo As Single
         Dim total As Single
         Dim total2 As Single
 
@@ -1132,8 +1132,8 @@ Public Class Cuotas
 
             ' impcuo is read without a null check, so every cuotas2 row must carry one; the extra
             ' rows write 0. The grid's trailing new row gives Nothing, which converts to 0.
-            langCode = DataGridView3.Rows(r).Cells(6).Value
-            total = total + langCode
+            impcuo = DataGridView3.Rows(r).Cells(6).Value
+            total = total + impcuo
 
         Next
         Label7.Text = Format(total, "0.00")
@@ -1141,11 +1141,11 @@ Public Class Cuotas
         For r = 0 To DataGridView3.Rows.Count - 1
 
             If DataGridView3.Rows(r).Cells(8).Value IsNot DBNull.Value Then
-                langCode2 = DataGridView3.Rows(r).Cells(8).Value
+                pagocuo = DataGridView3.Rows(r).Cells(8).Value
             Else
-                langCode2 = 0
+                pagocuo = 0
             End If
-            total2 = total2 + langCode2
+            total2 = total2 + pagocuo
 
         Next
         Label8.Text = Format(total2, "0.00")
