@@ -900,8 +900,7 @@ Public Class Cuotas
             comando.Parameters.AddWithValue("@credito", CajaDiaria1.TextBox4.Text)
             comando.Parameters.AddWithValue("@cheque", CajaDiaria1.TextBox5.Text)
             comando.Parameters.AddWithValue("@otros", CajaDiaria1.TextBox6.Text)
-            Dim respuesta As Integer
-            respuesta = comando.ExecuteScalar
+            comando.ExecuteScalar()
             conexcaj.Close()
         Catch ex As Exception
             ' Close on an already closed connection does not throw, so this also works when Open
@@ -932,8 +931,7 @@ Public Class Cuotas
             comando.Parameters.AddWithValue("@credito", -CajaDiaria1a.TextBox4.Text)
             comando.Parameters.AddWithValue("@cheque", -CajaDiaria1a.TextBox5.Text)
             comando.Parameters.AddWithValue("@otros", -CajaDiaria1a.TextBox6.Text)
-            Dim respuesta As Integer
-            respuesta = comando.ExecuteScalar
+            comando.ExecuteScalar()
             conexcaj.Close()
         Catch ex As Exception
             conexcaj.Close()
@@ -960,8 +958,7 @@ Public Class Cuotas
             comando.Parameters.AddWithValue("@credito", CajaDiaria2.TextBox4.Text)
             comando.Parameters.AddWithValue("@cheque", CajaDiaria2.TextBox5.Text)
             comando.Parameters.AddWithValue("@otros", CajaDiaria2.TextBox6.Text)
-            Dim respuesta As Integer
-            respuesta = comando.ExecuteScalar
+            comando.ExecuteScalar()
             conexcaj.Close()
         Catch ex As Exception
             conexcaj.Close()
@@ -988,8 +985,7 @@ Public Class Cuotas
             comando.Parameters.AddWithValue("@credito", CajaDiaria3.TextBox4.Text)
             comando.Parameters.AddWithValue("@cheque", CajaDiaria3.TextBox5.Text)
             comando.Parameters.AddWithValue("@otros", CajaDiaria3.TextBox6.Text)
-            Dim respuesta As Integer
-            respuesta = comando.ExecuteScalar
+            comando.ExecuteScalar()
             conexcaj.Close()
         Catch ex As Exception
             conexcaj.Close()
@@ -1019,8 +1015,7 @@ Public Class Cuotas
             comando.Parameters.AddWithValue("@credito", CajaDiaria3.TextBox4.Text)
             comando.Parameters.AddWithValue("@cheque", CajaDiaria3.TextBox5.Text)
             comando.Parameters.AddWithValue("@otros", CajaDiaria3.TextBox6.Text)
-            Dim respuesta As Integer
-            respuesta = comando.ExecuteScalar
+            comando.ExecuteScalar()
             conexcaj.Close()
         Catch ex As Exception
             conexcaj.Close()
@@ -1054,8 +1049,7 @@ Public Class Cuotas
             'Mandamos los parametros
             comando.Parameters.AddWithValue("@nro1", txtid.Text)
             'Ejecutamos la sentencia
-            Dim respuesta As Integer
-            respuesta = comando.ExecuteScalar
+            comando.ExecuteScalar()
             'cerramos la conexion
             conexcuo1.Close()
         Catch ex As Exception
@@ -1080,8 +1074,7 @@ Public Class Cuotas
             'Mandamos los parametros
             comando.Parameters.AddWithValue("@codigo", TextBox10.Text)
             'Ejecutamos la sentencia
-            Dim respuesta As Integer
-            respuesta = comando.ExecuteScalar
+            comando.ExecuteScalar()
             'cerramos la conexion
             conexcuo.Close()
         Catch ex As Exception
