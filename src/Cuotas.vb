@@ -45,11 +45,9 @@ Public Class Cuotas
 
         TextBox11.CharacterCasing = CharacterCasing.Upper
 
-        Dim p = Principal
-
         ' The / yields a Double, which Point rounds to an Integer, e.g. (1000 - 797) / 2 = 101.5
         ' gives 102.
-        Location = New Point((p.Width - Me.Width) / 2, 2)
+        Location = New Point((Principal.Width - Me.Width) / 2, 2)
         DataGridView1.DataSource = CargoCliente(TextBox10.Text)
         ' The grids are bound here, before the column setup below. That setup hides, names and
         ' sizes columns by name and index, so the columns must already exist.

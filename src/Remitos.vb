@@ -41,9 +41,7 @@ Partial Public Class Remitos
 
     Private Sub Remitos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim p = Principal
-
-        Location = New Point((p.Width - Me.Width) / 2, 2)
+        Location = New Point((Principal.Width - Me.Width) / 2, 2)
         TextBox1.Text = Date.Now.ToString("dd/MM/yyyy")
         conexcli.Open()
         Dim TablaRes As New DataTable
